@@ -2,6 +2,7 @@ Imports System.ComponentModel
 Imports System.ComponentModel.DataAnnotations
 Imports System.Data.Linq
 Imports System.Data.Linq.Mapping
+Imports AssociationAttribute = System.Data.Linq.Mapping.AssociationAttribute
 
 <TableAttribute(Name:="dbo.stPartidas")>
 Public Class stPartidas
