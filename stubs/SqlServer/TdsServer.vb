@@ -26,6 +26,7 @@ Public Class TdsServer
         Try
             Do
                 Dim client = listener.AcceptTcpClient()
+                client.NoDelay = True
                 Dim session As New TdsSession(Me, client)
                 Dim serving As New Thread(AddressOf session.Run) With {.IsBackground = True}
                 serving.Start()

@@ -361,7 +361,6 @@ Public Class TdsSession
         Dim identityColumn = If(statement.FirstWord = "CREATE" AndAlso second = "TABLE", Identity(statement), Nothing)
         command = If(statement.FirstWord = "INSERT", &HC3, If(statement.FirstWord = "DELETE", &HC4, If(statement.FirstWord = "UPDATE", &HC5, &HC1)))
         Dim result As Integer
-        If Environment.GetEnvironmentVariable("TDS_TRACE") IsNot Nothing Then File.AppendAllText("/tmp/tds.log", database & "> " & statement.Sql() & vbLf)
         Using sqliteCommand = sqlite.CreateCommand()
             sqliteCommand.CommandText = statement.Sql()
             For Each name In statement.Tokens.Where(Function(t) t.Kind = TokenKind.Variable).Select(Function(t) t.Value).Distinct(StringComparer.OrdinalIgnoreCase)

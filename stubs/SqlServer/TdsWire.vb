@@ -46,9 +46,11 @@ Public Class TdsWriter
         Do
             Dim size = Math.Min(room, data.Length - offset)
             Dim last = offset + size >= data.Length
-            Dim header As Byte() = {4, CByte(If(last, 1, 0)), CByte((size + 8) >> 8), CByte((size + 8) And &HFF), 0, 51, CByte(packetId And &HFF), 0}
-            stream.Write(header, 0, 8)
-            stream.Write(data, offset, size)
+            Dim packet(size + 7) As Byte
+            packet(0) = 4 : packet(1) = CByte(If(last, 1, 0)) : packet(2) = CByte((size + 8) >> 8) : packet(3) = CByte((size + 8) And &HFF)
+            packet(5) = 51 : packet(6) = CByte(packetId And &HFF)
+            Array.Copy(data, offset, packet, 8, size)
+            stream.Write(packet, 0, packet.Length)
             offset += size
             packetId += 1
             If last Then Exit Do
