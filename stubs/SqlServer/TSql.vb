@@ -49,7 +49,7 @@ End Class
 ''' <summary>One statement of a batch, rewritten for SQLite.</summary>
 Public Class Statement
     Public Tokens As List(Of Token)
-    ''' <summary>The T-SQL type of each result column that CONVERT or COUNT gives, by its alias.</summary>
+    ''' <summary>The T-SQL type of each result column that CONVERT gives, by its alias.</summary>
     Public AliasTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
     Public Sub New(tokens As List(Of Token))
@@ -241,12 +241,6 @@ Public Module TSql
                 token.Value = "last_insert_rowid"
             ElseIf token.Keyword = "ISNULL" AndAlso isCall Then
                 token.Value = "ifnull"
-            ElseIf token.Kind = TokenKind.Variable AndAlso token.Value.ToUpperInvariant() = "@@ROWCOUNT" Then
-                token.Kind = TokenKind.Word
-                token.Value = "changes()"
-            ElseIf (token.Keyword = "COUNT" OrElse token.Keyword = "COUNT_BIG") AndAlso isCall Then
-                Dim name = AliasAfter(tokens, Closing(tokens, open))
-                If name IsNot Nothing Then statement.AliasTypes(name) = If(token.Keyword = "COUNT", "Int", "BigInt")
             ElseIf token.Keyword = "CONVERT" AndAlso isCall Then
                 RewriteConvert(statement, i, open)
             End If

@@ -46,7 +46,12 @@ Public Class TdsSession
                         Dim r As New TdsReader(payload)
                         SkipAllHeaders(r)
                         Execute(Encoding.Unicode.GetString(payload, r.Position, payload.Length - r.Position), New Dictionary(Of String, Object), w, False)
-                    Case 3 : Rpc(New TdsReader(payload), w)
+                    Case 3
+                        Try
+                            Rpc(New TdsReader(payload), w)
+                        Catch ex As TdsException
+                            Failure(w, ex.Number, ex.Message)
+                        End Try
                     Case 14 : TransactionRequest(New TdsReader(payload), w)
                     Case 6 : Done(w, &HFD, &H20, 0, 0)
                     Case Else
@@ -177,18 +182,20 @@ Public Class TdsSession
     End Sub
 
     ''' <summary>Reads one RPC parameter's TYPE_INFO and value, as SQLite stores it.</summary>
-    Private Function ReadParameter(r As TdsReader) As Object
+    Private Shared Function ReadParameter(r As TdsReader) As Object
         Dim type = r.Byte()
         Select Case type
-            Case &H1F : Return DBNull.Value
-            Case &H30, &H32 : Return Number(r, type, 1)
-            Case &H34 : Return Number(r, type, 2)
-            Case &H38, &H3B, &H3A, &H7A : Return Number(r, type, 4)
-            Case &H7F, &H3E, &H3C, &H3D : Return Number(r, type, 8)
-            Case &H24, &H26, &H68, &H6D, &H6E, &H6F
+            Case &H26, &H68, &H6D, &H6F
                 r.Byte()
                 Dim size = r.Byte()
-                Return If(size = 0, DBNull.Value, Number(r, type, size))
+                If size = 0 Then Return DBNull.Value
+                If type = &H6D Then Return If(size = 4, CDbl(BitConverter.ToSingle(r.Bytes(4), 0)), BitConverter.ToDouble(r.Bytes(8), 0))
+                If type = &H6F AndAlso size = 4 Then Return Stored(Epoch1900.AddDays(r.Integer(2)).AddMinutes(r.Integer(2)))
+                If type = &H6F Then Return Stored(Epoch1900.AddDays(CInt(r.Integer(4))).AddMilliseconds(Math.Round(r.Integer(4) * 10 / 3.0)))
+                Dim value = r.Integer(size)
+                ' INTN values are signed, except TinyInt.
+                If size > 1 AndAlso size < 8 AndAlso value >= (1L << (8 * size - 1)) Then value -= 1L << (8 * size)
+                Return value
             Case &H6A, &H6C
                 r.Byte() : r.Byte()
                 Dim scale = r.Byte()
@@ -204,19 +211,9 @@ Public Class TdsSession
             Case &H28
                 If r.Byte() = 0 Then Return DBNull.Value
                 Return Stored(New Date(r.Integer(3) * TimeSpan.TicksPerDay))
-            Case &H29, &H2A, &H2B
-                Dim scale = r.Byte()
-                Dim size = r.Byte()
-                If size = 0 Then Return DBNull.Value
-                Dim timeSize = If(scale <= 2, 3, If(scale <= 4, 4, 5))
-                Dim time = r.Integer(timeSize) * CLng(Math.Pow(10, 7 - scale))
-                If type = &H29 Then Return New Date(time).ToString("HH:mm:ss.fffffff", CultureInfo.InvariantCulture)
-                Dim moment = New Date(r.Integer(3) * TimeSpan.TicksPerDay + time)
-                If type = &H2B Then moment = moment.AddMinutes(CShort(r.Integer(2)))
-                Return Stored(moment)
-            Case &HA5, &HAD, &HA7, &HAF, &HE7, &HEF
+            Case &HA7, &HAF, &HE7, &HEF
                 Dim maximum = r.UInt16()
-                If type = &HA7 OrElse type = &HAF OrElse type = &HE7 OrElse type = &HEF Then r.Bytes(5)
+                r.Bytes(5)
                 Dim data As Byte()
                 If maximum = &HFFFF Then
                     data = r.Plp()
@@ -224,50 +221,15 @@ Public Class TdsSession
                     Dim size = r.UInt16()
                     data = If(size = &HFFFF, Nothing, r.Bytes(size))
                 End If
-                Return Decode(type, data)
-            Case &H22, &H23, &H63
-                r.Integer(4)
-                If type <> &H22 Then r.Bytes(5)
+                If data Is Nothing Then Return DBNull.Value
+                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode, SqlType.Latin1).GetString(data)
+            Case &H63
+                r.Integer(4) : r.Bytes(5)
                 Dim size = r.Integer(4)
-                Return Decode(type, If(size = &HFFFFFFFFL, Nothing, r.Bytes(CInt(size))))
-            Case &HF1
-                r.Byte()
-                Return Decode(&HE7, r.Plp())
+                If size = &HFFFFFFFFL Then Return DBNull.Value
+                Return Encoding.Unicode.GetString(r.Bytes(CInt(size)))
         End Select
         Throw New TdsException(8016, "The stand-in does not read parameters of TDS type 0x" & type.ToString("X2") & ".")
-    End Function
-
-    Private Shared Function Decode(type As Integer, data As Byte()) As Object
-        If data Is Nothing Then Return DBNull.Value
-        Select Case type
-            Case &HE7, &HEF, &H63 : Return Encoding.Unicode.GetString(data)
-            Case &HA7, &HAF, &H23 : Return SqlType.Latin1.GetString(data)
-        End Select
-        Return data
-    End Function
-
-    ''' <summary>A fixed-size value of a numeric, money, date or GUID type.</summary>
-    Private Shared Function Number(r As TdsReader, type As Integer, size As Integer) As Object
-        Select Case type
-            Case &H3B, &H3E, &H6D
-                Dim data = r.Bytes(size)
-                Return If(size = 4, CDbl(BitConverter.ToSingle(data, 0)), BitConverter.ToDouble(data, 0))
-            Case &H3C, &H7A, &H6E
-                Dim units = If(size = 4, CLng(CInt(r.Integer(4))), (CLng(CInt(r.Integer(4))) << 32) Or r.Integer(4))
-                Return units / 10000.0
-            Case &H3A, &H3D, &H6F
-                If size = 4 Then
-                    Dim days = r.Integer(2)
-                    Return Stored(Epoch1900.AddDays(days).AddMinutes(r.Integer(2)))
-                End If
-                Dim day = CInt(r.Integer(4))
-                Return Stored(Epoch1900.AddDays(day).AddMilliseconds(Math.Round(r.Integer(4) * 10 / 3.0)))
-            Case &H24
-                Return New Guid(r.Bytes(16)).ToString().ToUpperInvariant()
-        End Select
-        Dim value = r.Integer(size)
-        If size < 8 AndAlso value >= (1L << (8 * size - 1)) AndAlso type <> &H30 AndAlso size > 1 Then value -= 1L << (8 * size)
-        Return value
     End Function
 
     ''' <summary>Dates are stored as text that sorts in time order.</summary>
@@ -315,7 +277,7 @@ Public Class TdsSession
                 Done(w, token, If(more, 1, 0) Or If(count >= 0, &H10, 0), command, Math.Max(count, 0))
             Catch ex As Exception When Not TypeOf ex Is IOException
                 Dim tds = TryCast(ex, TdsException)
-                [Error](w, If(tds Is Nothing, 50000, tds?.Number), ex.Message, 16)
+                [Error](w, If(tds Is Nothing, 50000, tds.Number), ex.Message, 16)
                 Done(w, token, 2 Or If(inProc, 1, 0), 0, 0)
                 failed = True
                 Exit For
