@@ -69,6 +69,7 @@ Public Class EntityLookupTests
         Assert.Equal("Diaz Ana", New pNotasPreliminares With {.tipoDamnificado = "L"c, .idDamnificado = lesionado.idRegistro}.Damnificado)
         Assert.Equal("Ruben Sosa", New pNotasPreliminares With {.tipoDamnificado = "V"c, .idDamnificado = vehiculo.idRegistro}.Damnificado)
         Assert.Equal("Kiosco Luz", New pNotasPreliminares With {.tipoDamnificado = "P"c, .idDamnificado = propiedad.idRegistro}.Damnificado)
+        Assert.Null(New pNotasPreliminares With {.tipoDamnificado = "X"c, .idDamnificado = lesionado.idRegistro}.Damnificado)
     End Sub
 
     Private Shared Function Cambio(deposito As stDepositos) As stCambioCubiertas
@@ -89,14 +90,16 @@ Public Class EntityLookupTests
             New stBajas With {.stEnvioCubiertas = New stEnvioCubiertas With {.stCambioCubiertas = Cambio(norte)}},
             New stBajas With {.stPartidas = New stPartidas With {.where = "d"c, .idWhere = sur.idDeposito}},
             New stBajas With {.stPartidas = New stPartidas With {.where = "b"c, .idWhere = coche.id}},
+            New stBajas With {.stPartidas = New stPartidas With {.where = "d"c, .idWhere = 99}},
             New stBajas With {.stPartidas = New stPartidas With {.where = "x"c, .idWhere = 1}},
             New stBajas With {.stEnvioCubiertas = New stEnvioCubiertas()}}
         Save({central, norte, sur, oeste, coche, cabecera}.Concat(bajas).ToArray())
 
         Using db As New LegalesDataContext()
             Dim leidas = bajas.Select(Function(b) db.stBajas.Single(Function(r) r.id = b.id)).ToList()
-            Assert.Equal({"Central", "Norte", "Sur", "Oeste", "", ""}, leidas.Select(Function(b) b.Deposito))
-            Assert.Equal({11, 12, 13, 14, -1, -1}, leidas.Select(Function(b) b.idDeposito))
+            Assert.Equal({"Central", "Norte", "Sur", "Oeste", "", "", ""}, leidas.Select(Function(b) b.Deposito))
+            ' For "d" the id is given without looking the depot up.
+            Assert.Equal({11, 12, 13, 14, 99, -1, -1}, leidas.Select(Function(b) b.idDeposito))
         End Using
     End Sub
 

@@ -31,7 +31,7 @@ Public Class SqlType
             Else
                 type.Length = Integer.Parse(args(0))
             End If
-        ElseIf type.Length = 0 Then
+        Else
             type.Length = If(type.Name.StartsWith("var") OrElse type.Name = "nvarchar", 4000, 1)
         End If
         Return type

@@ -31,12 +31,6 @@ Public Class TdsWriter
         UInt16(text.Length) : Bytes(Encoding.Unicode.GetBytes(text))
     End Sub
 
-    Public ReadOnly Property Length As Integer
-        Get
-            Return CInt(buffer.Length)
-        End Get
-    End Property
-
     ''' <summary>Sends what was written as one message of type 4 (tabular result), split in packets.</summary>
     Public Sub Send(stream As Stream, packetSize As Integer)
         Dim data = buffer.ToArray()
