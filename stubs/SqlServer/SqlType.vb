@@ -5,7 +5,7 @@ Public Class SqlType
     Public Shared ReadOnly Latin1 As Encoding = Encoding.GetEncoding(1252)
     ''' <summary>SQL_Latin1_General_CP1_CI_AS: code page 1252.</summary>
     Public Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
-    Private Shared ReadOnly Epoch1900 As New Date(1900, 1, 1)
+    Public Shared ReadOnly Epoch1900 As New Date(1900, 1, 1)
     Public Const MaxLength As Integer = Integer.MaxValue
 
     Public Name As String
@@ -143,7 +143,7 @@ Public Class SqlType
             Case Else
                 Dim data As Byte() = Nothing
                 If Not isNull Then
-                    Dim text = If(TypeOf value Is Date, CDate(value).ToString("yyyy-MM-dd HH:mm:ss.fff"), Convert.ToString(value, CultureInfo.InvariantCulture))
+                    Dim text = If(TypeOf value Is Date, Stored(CDate(value)), Convert.ToString(value, CultureInfo.InvariantCulture))
                     If Name = "char" OrElse Name = "nchar" Then text = text.PadRight(Length)
                     data = If(IsUnicode, Encoding.Unicode, Latin1).GetBytes(text)
                 End If
@@ -159,6 +159,11 @@ Public Class SqlType
                 End If
         End Select
     End Sub
+
+    ''' <summary>Dates are stored as text that sorts in time order.</summary>
+    Public Shared Function Stored(moment As Date) As String
+        Return moment.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture)
+    End Function
 
     Private Shared Function ToDate(value As Object) As Date
         If TypeOf value Is Date Then Return CDate(value)

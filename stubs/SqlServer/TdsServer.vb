@@ -56,7 +56,6 @@ Public Class TdsServer
     End Function
 
     Public Sub Drop(database As String)
-        SqliteConnection.ClearAllPools()
         For Each suffix In {"", "-wal", "-shm"}
             File.Delete(FileOf(database) & suffix)
         Next

@@ -13,7 +13,6 @@ End Class
 
 Public Class TdsSession
     Private Const ServerName As String = "tellaZo-stand-in"
-    Private Shared ReadOnly Epoch1900 As New Date(1900, 1, 1)
 
     Private ReadOnly server As TdsServer
     Private ReadOnly client As TcpClient
@@ -136,7 +135,7 @@ Public Class TdsSession
         Dim name = field(68)
         If name = "" Then name = "master"
         If Not server.Exists(name) Then
-            [Error](w, 4060, "Cannot open database """ & name & """ requested by the login. The login failed.", 11)
+            [Error](w, 4060, NoDatabase(name), 11)
             [Error](w, 18456, "Login failed for user '" & user & "'.", 14)
             Done(w, &HFD, 2, 0, 0)
             Return
@@ -190,8 +189,8 @@ Public Class TdsSession
                 Dim size = r.Byte()
                 If size = 0 Then Return DBNull.Value
                 If type = &H6D Then Return If(size = 4, CDbl(BitConverter.ToSingle(r.Bytes(4), 0)), BitConverter.ToDouble(r.Bytes(8), 0))
-                If type = &H6F AndAlso size = 4 Then Return Stored(Epoch1900.AddDays(r.Integer(2)).AddMinutes(r.Integer(2)))
-                If type = &H6F Then Return Stored(Epoch1900.AddDays(CInt(r.Integer(4))).AddMilliseconds(Math.Round(r.Integer(4) * 10 / 3.0)))
+                If type = &H6F AndAlso size = 4 Then Return SqlType.Stored(SqlType.Epoch1900.AddDays(r.Integer(2)).AddMinutes(r.Integer(2)))
+                If type = &H6F Then Return SqlType.Stored(SqlType.Epoch1900.AddDays(CInt(r.Integer(4))).AddMilliseconds(Math.Round(r.Integer(4) * 10 / 3.0)))
                 Dim value = r.Integer(size)
                 ' INTN values are signed, except TinyInt.
                 If size > 1 AndAlso size < 8 AndAlso value >= (1L << (8 * size - 1)) Then value -= 1L << (8 * size)
@@ -210,7 +209,7 @@ Public Class TdsSession
                 Return CDbl(New Decimal(parts(0), parts(1), parts(2), negative, CByte(scale)))
             Case &H28
                 If r.Byte() = 0 Then Return DBNull.Value
-                Return Stored(New Date(r.Integer(3) * TimeSpan.TicksPerDay))
+                Return SqlType.Stored(New Date(r.Integer(3) * TimeSpan.TicksPerDay))
             Case &HA7, &HAF, &HE7, &HEF
                 Dim maximum = r.UInt16()
                 r.Bytes(5)
@@ -232,9 +231,9 @@ Public Class TdsSession
         Throw New TdsException(8016, "The stand-in does not read parameters of TDS type 0x" & type.ToString("X2") & ".")
     End Function
 
-    ''' <summary>Dates are stored as text that sorts in time order.</summary>
-    Private Shared Function Stored(moment As Date) As String
-        Return moment.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture)
+    ''' <summary>SQL Server's error 4060, for a login or use that names a database that does not exist.</summary>
+    Private Shared Function NoDatabase(name As String) As String
+        Return "Cannot open database """ & name & """ requested by the login. The login failed."
     End Function
 
     Private Sub TransactionRequest(r As TdsReader, w As TdsWriter)
@@ -297,7 +296,7 @@ Public Class TdsSession
         Dim target = If(words.Count > 2, words(2).Bare, If(words.Count > 1, words(1).Bare, ""))
         Select Case statement.FirstWord
             Case "USE"
-                If Not server.Exists(target) Then Throw New TdsException(4060, "Cannot open database """ & target & """ requested by the login. The login failed.")
+                If Not server.Exists(target) Then Throw New TdsException(4060, NoDatabase(target))
                 sqlite.Dispose()
                 sqlite = server.Open(target)
                 EnvChange(w, 1, target, database)
