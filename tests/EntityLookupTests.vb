@@ -33,12 +33,17 @@ Public Class EntityLookupTests
         Save(reclamo, otro, sinEventos, aseguradora)
         Save(New rCiaDeSeguro With {.idCiaDeSeguro = aseguradora.idCiaDeSeguro, .idRecupero = reclamo.idReclamo})
 
-        Assert.Equal(New Date(2026, 3, 10), reclamo.fechaUltApertura)
-        Assert.Equal(250D, reclamo.montoReclamado)
+        ' As a screen's loop does: each value opens its own connection while the loop's is still open.
+        Dim leidos As New Dictionary(Of Integer, Object())
+        Using db As New LegalesDataContext()
+            For Each r In db.rReclamos
+                leidos(r.idReclamo) = {r.fechaUltApertura, r.montoReclamado}
+            Next
+        End Using
+        Assert.Equal({New Date(2026, 3, 10), 250D}, leidos(reclamo.idReclamo))
+        Assert.Equal({Date.MinValue, 0D}, leidos(sinEventos.idReclamo))
         Assert.Equal("La Segunda", reclamo.ciaSeguro)
         Assert.Equal(aseguradora.idCiaDeSeguro, reclamo.idCiaSeguroMETA)
-        Assert.Equal(Date.MinValue, sinEventos.fechaUltApertura)
-        Assert.Equal(0D, sinEventos.montoReclamado)
         Assert.Null(sinEventos.ciaSeguro)
         Assert.Equal(0, sinEventos.idCiaSeguroMETA)
     End Sub

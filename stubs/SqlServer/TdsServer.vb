@@ -46,10 +46,11 @@ Public Class TdsServer
 
     ''' <summary>Opens the database's file, creating it when it is missing.</summary>
     Public Function Open(database As String) As SqliteConnection
-        Dim connection As New SqliteConnection("Data Source=" & FileOf(database) & ";Version=3")
+        ' Without a journal mode in the string, Open switches the file out of WAL, which fails while another login holds it.
+        Dim connection As New SqliteConnection("Data Source=" & FileOf(database) & ";Version=3;Journal Mode=Wal")
         connection.Open()
         Using pragma = connection.CreateCommand()
-            pragma.CommandText = "PRAGMA journal_mode=WAL; PRAGMA synchronous=OFF; PRAGMA busy_timeout=10000"
+            pragma.CommandText = "PRAGMA synchronous=OFF; PRAGMA busy_timeout=10000"
             pragma.ExecuteNonQuery()
         End Using
         Return connection
