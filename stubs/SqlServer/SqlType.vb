@@ -84,6 +84,13 @@ Public Class SqlType
         End Get
     End Property
 
+    ''' <summary>Whether values go as PLP: VarChar(MAX), and any other name, which is sent as VarChar(MAX).</summary>
+    Private ReadOnly Property IsPlp As Boolean
+        Get
+            Return IsMax OrElse Affinity <> "TEXT"
+        End Get
+    End Property
+
     Private ReadOnly Property IsUnicode As Boolean
         Get
             Return Name = "nchar" OrElse Name = "nvarchar"
@@ -101,9 +108,9 @@ Public Class SqlType
             Case Else
                 ' Any other name is sent as VarChar(MAX).
                 If IsUnicode Then
-                    w.Byte(If(Name = "nchar", &HEF, &HE7)) : w.UInt16(If(IsMax, &HFFFF, Length * 2))
+                    w.Byte(If(Name = "nchar", &HEF, &HE7)) : w.UInt16(If(IsPlp, &HFFFF, Length * 2))
                 Else
-                    w.Byte(If(Name = "char", &HAF, &HA7)) : w.UInt16(If(IsMax OrElse Name <> "char" AndAlso Name <> "varchar", &HFFFF, Length))
+                    w.Byte(If(Name = "char", &HAF, &HA7)) : w.UInt16(If(IsPlp, &HFFFF, Length))
                 End If
                 w.Bytes(Collation)
         End Select
@@ -147,7 +154,7 @@ Public Class SqlType
                     If Name = "char" OrElse Name = "nchar" Then text = text.PadRight(Length)
                     data = If(IsUnicode, Encoding.Unicode, Latin1).GetBytes(text)
                 End If
-                If IsMax OrElse Not {"char", "varchar", "nchar", "nvarchar"}.Contains(Name) Then
+                If IsPlp Then
                     ' PLP: the total length, the data as one chunk, and a zero-length chunk.
                     If data Is Nothing Then w.Integer(-1, 8) : Return
                     w.Integer(data.Length, 8)

@@ -316,4 +316,39 @@ Public Module TSql
             tokens.Add(New Token(TokenKind.Space, " LIMIT " & pending.Pop().Item2))
         End While
     End Sub
+
+    ''' <summary>
+    ''' Takes IDENTITY (and the NOT NULL before it) off a CREATE TABLE column and returns that column's
+    ''' name: a trigger fills it from the row id, so SCOPE_IDENTITY() gives it whatever its integer type.
+    ''' </summary>
+    Public Function Identity(statement As Statement) As String
+        Dim tokens = statement.Tokens
+        Dim depth = 0
+        Dim columnStart = -1
+        For i = 0 To tokens.Count - 1
+            If tokens(i).IsSymbol("(") Then
+                depth += 1
+                If depth = 1 Then columnStart = i + 1
+            ElseIf tokens(i).IsSymbol(")") Then
+                depth -= 1
+            ElseIf depth = 1 AndAlso tokens(i).IsSymbol(",") Then
+                columnStart = i + 1
+            ElseIf depth = 1 AndAlso tokens(i).Keyword = "IDENTITY" Then
+                Dim column = tokens(NextSignificant(tokens, columnStart)).Bare
+                tokens(i).Value = ""
+                Dim seed = NextSignificant(tokens, i + 1)
+                If seed < tokens.Count AndAlso tokens(seed).IsSymbol("(") Then
+                    For j = seed To Closing(tokens, seed) : tokens(j).Value = "" : Next
+                End If
+                For k = columnStart To i - 2
+                    Dim following = NextSignificant(tokens, k + 1)
+                    If tokens(k).Keyword = "NOT" AndAlso tokens(following).Keyword = "NULL" Then
+                        tokens(k).Value = "" : tokens(following).Value = ""
+                    End If
+                Next
+                Return column
+            End If
+        Next
+        Return Nothing
+    End Function
 End Module

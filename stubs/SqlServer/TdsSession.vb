@@ -13,6 +13,8 @@ End Class
 
 Public Class TdsSession
     Private Const ServerName As String = "tellaZo-stand-in"
+    ''' <summary>10.50.1600, SQL Server 2008 R2.</summary>
+    Private Shared ReadOnly Version As Byte() = {10, 50, 6, &H40}
 
     Private ReadOnly server As TdsServer
     Private ReadOnly client As TcpClient
@@ -102,11 +104,13 @@ Public Class TdsSession
     ''' <summary>A pooled connection that is used again starts over in its login database.</summary>
     Private Sub ResetConnection(rollback As Boolean)
         If rollback AndAlso inTransaction Then Exec("ROLLBACK") : inTransaction = False
-        If Not database.Equals(loginDatabase, StringComparison.OrdinalIgnoreCase) Then
-            sqlite.Dispose()
-            sqlite = server.Open(loginDatabase)
-            database = loginDatabase
-        End If
+        If Not database.Equals(loginDatabase, StringComparison.OrdinalIgnoreCase) Then SwitchTo(loginDatabase)
+    End Sub
+
+    Private Sub SwitchTo(name As String)
+        sqlite.Dispose()
+        sqlite = server.Open(name)
+        database = name
     End Sub
 
     Private Sub PreLogin(w As TdsWriter)
@@ -118,7 +122,7 @@ Public Class TdsSession
             offset += item.Item2
         Next
         w.Byte(&HFF)
-        w.Bytes({10, 50, 6, &H40, 0, 0})
+        w.Bytes(Version) : w.UInt16(0)
         w.Byte(2) : w.Byte(0) : w.Byte(0)
     End Sub
 
@@ -154,7 +158,7 @@ Public Class TdsSession
         w.Byte(&HAD) : w.UInt16(10 + program.Length * 2) : w.Byte(1)
         w.Bytes({&H73, &HB, 0, 3})
         w.BVarChar(program)
-        w.Bytes({10, 50, 6, &H40})
+        w.Bytes(Version)
         Done(w, &HFD, 0, 0, 0)
     End Sub
 
@@ -297,10 +301,8 @@ Public Class TdsSession
         Select Case statement.FirstWord
             Case "USE"
                 If Not server.Exists(target) Then Throw New TdsException(4060, NoDatabase(target))
-                sqlite.Dispose()
-                sqlite = server.Open(target)
                 EnvChange(w, 1, target, database)
-                database = target
+                SwitchTo(target)
                 Return -1
             Case "SET"
                 Return -1
@@ -319,7 +321,7 @@ Public Class TdsSession
                 If words.Any(Function(t) t.Keyword = "FOREIGN") Then Return -1
         End Select
         TSql.Rewrite(statement)
-        Dim identityColumn = If(statement.FirstWord = "CREATE" AndAlso second = "TABLE", Identity(statement), Nothing)
+        Dim identityColumn = If(statement.FirstWord = "CREATE" AndAlso second = "TABLE", TSql.Identity(statement), Nothing)
         command = If(statement.FirstWord = "INSERT", &HC3, If(statement.FirstWord = "DELETE", &HC4, If(statement.FirstWord = "UPDATE", &HC5, &HC1)))
         Dim result As Integer
         Using sqliteCommand = sqlite.CreateCommand()
@@ -341,43 +343,6 @@ Public Class TdsSession
                  "] IS NULL BEGIN UPDATE [" & table & "] SET [" & identityColumn & "] = NEW.rowid WHERE rowid = NEW.rowid; END")
         End If
         Return result
-    End Function
-
-    ''' <summary>
-    ''' Takes IDENTITY (and the NOT NULL before it) off a CREATE TABLE column and returns that column's
-    ''' name: a trigger fills it from the row id, so SCOPE_IDENTITY() gives it whatever its integer type.
-    ''' </summary>
-    Private Shared Function Identity(statement As Statement) As String
-        Dim tokens = statement.Tokens
-        Dim depth = 0
-        Dim columnStart = -1
-        For i = 0 To tokens.Count - 1
-            If tokens(i).IsSymbol("(") Then
-                depth += 1
-                If depth = 1 Then columnStart = i + 1
-            ElseIf tokens(i).IsSymbol(")") Then
-                depth -= 1
-            ElseIf depth = 1 AndAlso tokens(i).IsSymbol(",") Then
-                columnStart = i + 1
-            ElseIf depth = 1 AndAlso tokens(i).Keyword = "IDENTITY" Then
-                Dim column = tokens.Skip(columnStart).First(Function(t) t.Significant).Bare
-                tokens(i).Value = ""
-                Dim j = i + 1
-                While j < tokens.Count AndAlso Not tokens(j).Significant : j += 1 : End While
-                If j < tokens.Count AndAlso tokens(j).IsSymbol("(") Then
-                    While Not tokens(j).IsSymbol(")") : tokens(j).Value = "" : j += 1 : End While
-                    tokens(j).Value = ""
-                End If
-                For k = columnStart To i - 2
-                    If tokens(k).Keyword = "NOT" AndAlso tokens.Skip(k + 1).First(Function(t) t.Significant).Keyword = "NULL" Then
-                        tokens(k).Value = ""
-                        tokens.Skip(k + 1).First(Function(t) t.Significant).Value = ""
-                    End If
-                Next
-                Return column
-            End If
-        Next
-        Return Nothing
     End Function
 
     ''' <summary>COLMETADATA, then a ROW for each row; returns the row count.</summary>
