@@ -5,15 +5,6 @@ Public Class EntityLookupTests
         standIn.EnsureDatabase()
     End Sub
 
-    Private Shared Sub Save(ParamArray entities As Object())
-        Using db As New LegalesDataContext()
-            For Each entity In entities
-                db.GetTable(entity.GetType()).InsertOnSubmit(entity)
-            Next
-            db.SubmitChanges()
-        End Using
-    End Sub
-
     Private Shared Function Evento(tipo As Integer, fecha As Date, monto As Decimal?) As rNovedades
         Return New rNovedades With {.idTipoNovedad = tipo, .fecha = fecha, .montoReclamado = monto}
     End Function
@@ -30,8 +21,8 @@ Public Class EntityLookupTests
         otro.rNovedades.Add(Evento(1, New Date(2026, 5, 1), 555D))
         Dim sinEventos As New rReclamos With {.titulo = "Sin eventos", .pHeader = reclamo.pHeader}
         Dim aseguradora As New tCiaDeSeguro With {.CiaDeSeguro = "La Segunda"}
-        Save(reclamo, otro, sinEventos, aseguradora)
-        Save(New rCiaDeSeguro With {.idCiaDeSeguro = aseguradora.idCiaDeSeguro, .idRecupero = reclamo.idReclamo})
+        StandIn.Save(reclamo, otro, sinEventos, aseguradora)
+        StandIn.Save(New rCiaDeSeguro With {.idCiaDeSeguro = aseguradora.idCiaDeSeguro, .idRecupero = reclamo.idReclamo})
 
         ' As a screen's loop does: each value opens its own connection while the loop's is still open.
         Dim leidos As New Dictionary(Of Integer, Object())
@@ -53,7 +44,7 @@ Public Class EntityLookupTests
         Dim reclamo As New rReclamos With {.titulo = "Lesiones", .pHeader = New pHeader With {.SiniestroCia = 7788}}
         Dim novedad = Evento(42, New Date(2026, 6, 1), Nothing)
         reclamo.rNovedades.Add(novedad)
-        Save(reclamo, New tTipoNovedad With {.idTipoNovedad = 42, .Novedad = "Apertura judicial", .Rubro = "Judicial"})
+        StandIn.Save(reclamo, New tTipoNovedad With {.idTipoNovedad = 42, .Novedad = "Apertura judicial", .Rubro = "Judicial"})
 
         Using db As New LegalesDataContext()
             Dim leida = db.rNovedades.Single(Function(n) n.idNovedad = novedad.idNovedad)
@@ -69,7 +60,7 @@ Public Class EntityLookupTests
         Dim lesionado As New pLesionados With {.ApellidoLesionado = "Diaz", .NombreLesionado = "Ana"}
         Dim vehiculo As New pVehiculo With {.NombreConductor = "Ruben Sosa"}
         Dim propiedad As New pPropiedad With {.NombrePropietario = "Kiosco Luz"}
-        Save(lesionado, vehiculo, propiedad)
+        StandIn.Save(lesionado, vehiculo, propiedad)
 
         Assert.Equal("Diaz Ana", New pNotasPreliminares With {.tipoDamnificado = "L"c, .idDamnificado = lesionado.idRegistro}.Damnificado)
         Assert.Equal("Ruben Sosa", New pNotasPreliminares With {.tipoDamnificado = "V"c, .idDamnificado = vehiculo.idRegistro}.Damnificado)
@@ -98,7 +89,7 @@ Public Class EntityLookupTests
             New stBajas With {.stPartidas = New stPartidas With {.where = "d"c, .idWhere = 99}},
             New stBajas With {.stPartidas = New stPartidas With {.where = "x"c, .idWhere = 1}},
             New stBajas With {.stEnvioCubiertas = New stEnvioCubiertas()}}
-        Save({central, norte, sur, oeste, coche, cabecera}.Concat(bajas).ToArray())
+        StandIn.Save({central, norte, sur, oeste, coche, cabecera}.Concat(bajas).ToArray())
 
         Using db As New LegalesDataContext()
             Dim leidas = bajas.Select(Function(b) db.stBajas.Single(Function(r) r.id = b.id)).ToList()
@@ -117,7 +108,7 @@ Public Class EntityLookupTests
         parte.pPropiedad.Add(New pPropiedad With {.NombrePropietario = "Panaderia Sol"})
         parte.pTestigos.Add(New pTestigos With {.NombreTestigo = "Juan", .ApellidoTestigo = "Gil"})
         parte.pNotas.Add(New pNotas With {.Nota = "Denuncia hecha", .documento = "acta.pdf//"})
-        Save(parte)
+        StandIn.Save(parte)
         Assert.True(parte.Idheader > 0)
         Assert.Equal(parte.Idheader, parte.pVehiculo.Single().idHeader)
         Assert.Equal(parte.Idheader, parte.pLesionados.Single().idHeader)

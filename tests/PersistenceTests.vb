@@ -12,10 +12,7 @@ Public Class PersistenceTests
                                            .finalizada = False, .fechaVencimiento = New Date(2026, 4, 1)}
         orden.mCorrectivoDetalle.Add(New mCorrectivoDetalle With {.observaciones = "Frenos", .finalizado = False})
         orden.mCorrectivoDetalle.Add(New mCorrectivoDetalle With {.observaciones = "Luces", .finalizado = False})
-        Using db As New LegalesDataContext()
-            db.mCorrectivo.InsertOnSubmit(orden)
-            db.SubmitChanges()
-        End Using
+        StandIn.Save(orden)
         Return orden
     End Function
 
@@ -65,10 +62,7 @@ Public Class PersistenceTests
         Dim empresa As New tEmpresa With {.idEmpresa = 7, .Nombre = "Transportes del Sur", .NombreAbreviado = "TDS", .CodPostal = 1870}
         empresa.tLinea.Add(New tLinea With {.idLinea = 70, .Descripcion = "Linea 70"})
         empresa.tLinea.Add(New tLinea With {.idLinea = 71, .Descripcion = "Linea 71"})
-        Using db As New LegalesDataContext()
-            db.tEmpresa.InsertOnSubmit(empresa)
-            db.SubmitChanges()
-        End Using
+        StandIn.Save(empresa)
         Using db As New LegalesDataContext()
             Dim leida = db.tEmpresa.Single(Function(e) e.idEmpresa = 7)
             Assert.Equal("TDS", leida.NombreAbreviado)
@@ -82,10 +76,7 @@ Public Class PersistenceTests
         Dim necesidad As New stNecesidadCompra With {.fecha = New Date(2026, 2, 1), .observaciones = "Mensual", .idDeposito = 2, .confirmada = True}
         necesidad.stNecesidadCompraDetalle.Add(New stNecesidadCompraDetalle With {.idArticulo = 100, .cantidad = 4})
         necesidad.stNecesidadCompraDetalle.Add(New stNecesidadCompraDetalle With {.idArticulo = 101, .cantidad = 6})
-        Using db As New LegalesDataContext()
-            db.stNecesidadCompra.InsertOnSubmit(necesidad)
-            db.SubmitChanges()
-        End Using
+        StandIn.Save(necesidad)
         Using db As New LegalesDataContext()
             Dim leida = db.stNecesidadCompra.Single(Function(n) n.id = necesidad.id)
             Assert.Equal("Mensual", leida.observaciones)

@@ -35,6 +35,16 @@ Public Class StandIn
         End Using
     End Sub
 
+    ''' <summary>Inserts the entities, with what they hold, in one SubmitChanges of a new context.</summary>
+    Public Shared Sub Save(ParamArray entities As Object())
+        Using db As New LegalesDataContext()
+            For Each entity In entities
+                db.GetTable(entity.GetType()).InsertOnSubmit(entity)
+            Next
+            db.SubmitChanges()
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Stop()
     End Sub
