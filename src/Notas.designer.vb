@@ -536,13 +536,13 @@ Public Class pNotasPreliminares
 			Select Case tipoDamnificado
 				Case "L"
 					Dim Dam As pLesionados = db.pLesionados.FirstOrDefault(Function(l) l.idRegistro = idDamnificado)
-					result = Dam.ApellidoLesionado + " " + Dam.NombreLesionado
+					If (Not (Dam) Is Nothing) Then result = Dam.ApellidoLesionado + " " + Dam.NombreLesionado
 				Case "V"
 					Dim Dam As pVehiculo = db.pVehiculo.FirstOrDefault(Function(l) l.idRegistro = idDamnificado)
-					result = Dam.NombreConductor
+					If (Not (Dam) Is Nothing) Then result = Dam.NombreConductor
 				Case "P"
 					Dim Dam As pPropiedad = db.pPropiedad.FirstOrDefault(Function(l) l.idRegistro = idDamnificado)
-					result = Dam.NombrePropietario
+					If (Not (Dam) Is Nothing) Then result = Dam.NombrePropietario
 			End Select
 			Return result
 		End Get
