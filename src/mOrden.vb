@@ -438,7 +438,7 @@ Public Class mOrden
                     ' partner's id.
                     Me._id = value.id
                 End If
-                Me.SendPropertyChanged("mOrden")
+                Me.SendPropertyChanged("mOrden2")
             End If
         End Set
     End Property
