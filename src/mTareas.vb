@@ -375,7 +375,7 @@ Public Class mTareas
 				Else
 					Me._idTareaPrincipal = CType(Nothing, System.Nullable(Of Short))
 				End If
-				Me.SendPropertyChanged("mTareas")
+				Me.SendPropertyChanged("g")
 			End If
 		End Set
 	End Property
