@@ -1327,7 +1327,7 @@ Public Class pHeader
                     ' Idheader is not nullable, so clearing the link sets the key to 0.
                     Me._Idheader = 0
                 End If
-                Me.SendPropertyChanged("pHeader")
+                Me.SendPropertyChanged("h")
 
             End If
         End Set
@@ -1602,7 +1602,10 @@ Public Class pHeader
     Public ReadOnly Property EmpresaAbreviada As String
         Get
             ' Reads through tEmpresa, so a header with no company loaded or assigned, for example
-            ' with Empresa set to Nothing, throws NullReferenceException.
+            ' with Empresa set to Nothing, returns empty text.
+            If Me.tEmpresa Is Nothing Then
+                Return String.Empty
+            End If
             Return Me.tEmpresa.NombreAbreviado
 
 
