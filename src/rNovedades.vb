@@ -22,9 +22,8 @@ Partial Public Class rNovedades
     <ScaffoldColumn(True)> _
     Public ReadOnly Property nroSiniestro() As Integer
         Get
-            ' Needs rReclamos, its pHeader and SiniestroCia all set; .Value fails when
-            ' SiniestroCia is null.
-            Return Me.rReclamos.pHeader.SiniestroCia.Value
+            ' Needs rReclamos and its pHeader set; a null SiniestroCia returns 0.
+            Return Me.rReclamos.pHeader.SiniestroCia.GetValueOrDefault()
         End Get
     End Property
 
