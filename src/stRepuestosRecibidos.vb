@@ -336,7 +336,7 @@ Public Class stRepuestosRecibidos
 					' The key is not nullable, so clearing the link sets it to 0.
 					Me._id = CType(Nothing,Integer)
 				End If
-				Me.SendPropertyChanged("stRepuestosRecibidos")
+				Me.SendPropertyChanged("stRepuestosRecibidos2")
 			End If
 		End Set
 	End Property
