@@ -184,7 +184,7 @@ Public Class stPartidas
             If Me._where.Equals(value) = False Then
                 Me.SendPropertyChanging()
                 Me._where = value
-                Me.SendPropertyChanged("[where]")
+                Me.SendPropertyChanged("where")
             End If
         End Set
     End Property

@@ -568,7 +568,7 @@ Public Class stMovimientosStock
                 Else
                     Me._idMov = CType(0, Integer)
                 End If
-                Me.SendPropertyChanged("stMovimientosStock")
+                Me.SendPropertyChanged("stMovimientosStock2")
             End If
         End Set
     End Property
