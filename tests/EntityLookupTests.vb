@@ -66,6 +66,10 @@ Public Class EntityLookupTests
         Assert.Equal("Ruben Sosa", New pNotasPreliminares With {.tipoDamnificado = "V"c, .idDamnificado = vehiculo.idRegistro}.Damnificado)
         Assert.Equal("Kiosco Luz", New pNotasPreliminares With {.tipoDamnificado = "P"c, .idDamnificado = propiedad.idRegistro}.Damnificado)
         Assert.Null(New pNotasPreliminares With {.tipoDamnificado = "X"c, .idDamnificado = lesionado.idRegistro}.Damnificado)
+        ' A note whose injured party has no id, or whose record is gone, names nobody.
+        For Each tipo In "LVP"
+            Assert.Null(New pNotasPreliminares With {.tipoDamnificado = tipo}.Damnificado)
+        Next
     End Sub
 
     Private Shared Function Cambio(deposito As stDepositos) As stCambioCubiertas
@@ -88,14 +92,15 @@ Public Class EntityLookupTests
             New stBajas With {.stPartidas = New stPartidas With {.where = "b"c, .idWhere = coche.id}},
             New stBajas With {.stPartidas = New stPartidas With {.where = "d"c, .idWhere = 99}},
             New stBajas With {.stPartidas = New stPartidas With {.where = "x"c, .idWhere = 1}},
-            New stBajas With {.stEnvioCubiertas = New stEnvioCubiertas()}}
+            New stBajas With {.stEnvioCubiertas = New stEnvioCubiertas()},
+            New stBajas With {.stCambioCubiertas = Cambio(Nothing)}}
         StandIn.Save({central, norte, sur, oeste, coche, cabecera}.Concat(bajas).ToArray())
 
         Using db As New LegalesDataContext()
             Dim leidas = bajas.Select(Function(b) db.stBajas.Single(Function(r) r.id = b.id)).ToList()
-            Assert.Equal({"Central", "Norte", "Sur", "Oeste", "", "", ""}, leidas.Select(Function(b) b.Deposito))
-            ' For "d" the id is given without looking the depot up.
-            Assert.Equal({11, 12, 13, 14, 99, -1, -1}, leidas.Select(Function(b) b.idDeposito))
+            Assert.Equal({"Central", "Norte", "Sur", "Oeste", "", "", "", ""}, leidas.Select(Function(b) b.Deposito))
+            ' For "d" the id is given without looking the depot up; a tyre order with no depot gives -1.
+            Assert.Equal({11, 12, 13, 14, 99, -1, -1, -1}, leidas.Select(Function(b) b.idDeposito))
         End Using
     End Sub
 

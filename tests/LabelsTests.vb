@@ -17,6 +17,11 @@ Public Class LabelsTests
         Assert.Equal("345", requisito.idParte)
         Assert.Equal("Choque", requisito.tituloReclamo)
         Assert.Equal("345", declaracion.idHeader)
+
+        ' A report with no company yet, and a claim whose report has no insurer number yet.
+        Dim nuevo As New pHeader
+        Assert.Equal("", nuevo.EmpresaAbreviada)
+        Assert.Equal(0, New rNovedades With {.rReclamos = New rReclamos With {.pHeader = nuevo}}.nroSiniestro)
     End Sub
 
     <Fact>
