@@ -10,7 +10,7 @@ Imports System.Linq.Expressions
 ''' <summary>
 ''' Task row. Besides its own columns, it is the parent end of eight child collections. It is also
 ''' the child end of two references through nullable keys: its category (mRubros) and its parent
-''' task (g).
+''' task (mTareas2).
 ''' </summary>
 <Global.System.Data.Linq.Mapping.TableAttribute(Name:="dbo.mTareas")>  _
 Public Class mTareas
@@ -181,8 +181,8 @@ Public Class mTareas
 		End Get
 		Set
 			If (Me._idTareaPrincipal.Equals(value) = false) Then
-				' Same rule for the parent task: once g is loaded or assigned, change the parent
-				' through g.
+				' Same rule for the parent task: once mTareas2 is loaded or assigned, change the parent
+				' through mTareas2.
 				If Me._mTareas.HasLoadedOrAssignedValue Then
 					Throw New ForeignKeyReferenceAlreadyHasValueException()
 				End If
@@ -279,7 +279,7 @@ Public Class mTareas
 	
 	''' <summary>
 	''' Self-association that holds the tasks whose idTareaPrincipal equals this id. Its other end
-	''' is g.
+	''' is mTareas2.
 	''' </summary>
 	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="mTareas_mTareas", Storage:="_mTareas1", ThisKey:="id", OtherKey:="idTareaPrincipal")>  _
 	Public Property mTareas1() As EntitySet(Of mTareas)
@@ -351,7 +351,7 @@ Public Class mTareas
 	End Property
 	
 	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="mTareas_mTareas", Storage:="_mTareas", ThisKey:="idTareaPrincipal", OtherKey:="id", IsForeignKey:=true)>  _
-	Public Property g() As mTareas
+	Public Property mTareas2() As mTareas
 		Get
 			Return Me._mTareas.Entity
 		End Get
@@ -361,12 +361,12 @@ Public Class mTareas
 						OrElse (Me._mTareas.HasLoadedOrAssignedValue = false)) Then
 				Me.SendPropertyChanging
 				If (Not (previousValue) Is Nothing) Then
-					' Cleared before Remove so detach_mTareas1, which sets g to Nothing, finds
+					' Cleared before Remove so detach_mTareas1, which sets mTareas2 to Nothing, finds
 					' nothing to change and does not loop back.
 					Me._mTareas.Entity = Nothing
 					previousValue.mTareas1.Remove(Me)
 				End If
-				' Set before Add so attach_mTareas1, which assigns this task to g again, ends as a
+				' Set before Add so attach_mTareas1, which assigns this task to mTareas2 again, ends as a
 				' no-op.
 				Me._mTareas.Entity = value
 				If (Not (value) Is Nothing) Then
@@ -375,7 +375,7 @@ Public Class mTareas
 				Else
 					Me._idTareaPrincipal = CType(Nothing, System.Nullable(Of Short))
 				End If
-				Me.SendPropertyChanged("g")
+				Me.SendPropertyChanged("mTareas2")
 			End If
 		End Set
 	End Property
@@ -446,13 +446,13 @@ Public Class mTareas
 	
 	Private Sub attach_mTareas1(ByVal entity As mTareas)
 		Me.SendPropertyChanging
-		' Goes through g, so the child task's idTareaPrincipal takes this id.
-		entity.g = Me
+		' Goes through mTareas2, so the child task's idTareaPrincipal takes this id.
+		entity.mTareas2 = Me
 	End Sub
 	
 	Private Sub detach_mTareas1(ByVal entity As mTareas)
 		Me.SendPropertyChanging
-		entity.g = Nothing
+		entity.mTareas2 = Nothing
 	End Sub
 	
 	Private Sub attach_mTareasConjuntos(ByVal entity As mTareasConjuntos)

@@ -164,8 +164,8 @@ Public Class pHeader
             If ((Me._Idheader = value) _
                         = False) Then
 
-                ' Idheader is also the key of the self-link h. Once h is loaded or assigned, the
-                ' key follows that link and can only change by assigning h.
+                ' Idheader is also the key of the self-link pHeader2. Once pHeader2 is loaded or assigned, the
+                ' key follows that link and can only change by assigning pHeader2.
                 If Me._pHeader.HasLoadedOrAssignedValue Then
 
                     Throw New System.Data.Linq.ForeignKeyReferenceAlreadyHasValueException
@@ -1125,7 +1125,7 @@ Public Class pHeader
     End Property
 
     ''' <summary>
-    ''' One-to-one self-link on Idheader. This side holds no key (IsForeignKey False) and mirrors h,
+    ''' One-to-one self-link on Idheader. This side holds no key (IsForeignKey False) and mirrors pHeader2,
     ''' which owns it.
     ''' </summary>
     <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="pHeader_pHeader", Storage:="_pHeader1", ThisKey:="Idheader", OtherKey:="Idheader", IsUnique:=True, IsForeignKey:=False) _
@@ -1147,12 +1147,12 @@ Public Class pHeader
                 Me.SendPropertyChanging()
                 If (previousValue IsNot Nothing) Then
 
-                    ' This side is cleared first. When previousValue.h then calls back into
+                    ' This side is cleared first. When previousValue.pHeader2 then calls back into
                     ' pHeader1 with Nothing, that call finds Nothing already assigned and stops,
                     ' so the two setters do not keep calling each other.
                     Me._pHeader1.Entity = Nothing
 
-                    previousValue.h = Nothing
+                    previousValue.pHeader2 = Nothing
 
                 End If
 
@@ -1160,9 +1160,9 @@ Public Class pHeader
 
                 If (value IsNot Nothing) Then
 
-                    ' Through the h setter, value takes this header's Idheader as its own key. The
+                    ' Through the pHeader2 setter, value takes this header's Idheader as its own key. The
                     ' two records stay linked only while they share the same Idheader.
-                    value.h = Me
+                    value.pHeader2 = Me
 
                 End If
 
@@ -1289,7 +1289,7 @@ Public Class pHeader
     ''' </summary>
     <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="pHeader_pHeader", Storage:="_pHeader", ThisKey:="Idheader", OtherKey:="Idheader", IsForeignKey:=True) _
     >
-    Public Property h() As pHeader
+    Public Property pHeader2() As pHeader
 
         Get
             Return Me._pHeader.Entity
@@ -1309,7 +1309,7 @@ Public Class pHeader
 
                 If (previousValue IsNot Nothing) Then
                     ' The reference is cleared before previousValue.pHeader1 is reset. The
-                    ' reciprocal call back into h then finds it already empty and does not come
+                    ' reciprocal call back into pHeader2 then finds it already empty and does not come
                     ' back here.
                     Me._pHeader.Entity = Nothing
                     previousValue.pHeader1 = Nothing
@@ -1327,7 +1327,7 @@ Public Class pHeader
                     ' Idheader is not nullable, so clearing the link sets the key to 0.
                     Me._Idheader = 0
                 End If
-                Me.SendPropertyChanged("h")
+                Me.SendPropertyChanged("pHeader2")
 
             End If
         End Set
